@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Builds the site and serves it on http://127.0.0.1:8080/ until stopped: fastcgi-mono-server4 runs src/, nginx stands in for IIS.
+set -eu
+cd "$(dirname "$0")"
+dotnet build src/App.vbproj
+mkdir -p .run
+trap 'kill $(jobs -p) 2>/dev/null' EXIT
+fastcgi-mono-server4 /applications=/:"$PWD/src/" /socket=tcp:127.0.0.1:9000 &
+nginx -p "$PWD/" -c stubs/nginx.conf &
+wait

@@ -28,7 +28,7 @@ Public Class OpenTests
         Assert.Empty(Ticked(html))
 
         Assert.Equal(HttpStatusCode.Redirect, PostBack(client, EditUrl(missing), html, "SaveButton", "PS Auditing").StatusCode)
-        Assert.Equal("", NameLabel(GetPage(client, EditUrl(missing))))
+        Assert.Empty(Ticked(GetPage(client, EditUrl(missing))))
     End Sub
 End Class
 

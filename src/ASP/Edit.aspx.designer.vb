@@ -16,10 +16,7 @@ Namespace ASP
             Me.AppRelativeVirtualPath = "~/admin/securityadmins/edit.aspx"
             If Not __initialized Then
                 __stringResource = Me.ReadStringResource()
-                Dim dependencies(1) As String
-                dependencies(0) = "~/admin/securityadmins/edit.aspx"
-                dependencies(1) = "~/admin/securityadmins/edit.aspx.vb"
-                __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                __fileDependencies = Me.GetWrappedFileDependencies(New String() {"~/admin/securityadmins/edit.aspx", "~/admin/securityadmins/edit.aspx.vb"})
                 __initialized = True
             End If
         End Sub
@@ -722,14 +719,8 @@ Namespace ASP
             ctrl.CheckChildNodes = True
             ctrl.CheckBoxes = True
             ctrl.MultipleSelect = False
-            Dim fontNames(3) As String
-            fontNames(0) = "'Segoe UI'"
-            fontNames(1) = "Tahoma"
-            fontNames(2) = "arial"
-            fontNames(3) = "sans-serif"
-            ctrl.Font.Names = fontNames
-            Dim fontSize As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(13.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-            ctrl.Font.Size = New Global.System.Web.UI.WebControls.FontUnit(fontSize)
+            ctrl.Font.Names = New String() {"'Segoe UI'", "Tahoma", "arial", "sans-serif"}
+            ctrl.Font.Size = New Global.System.Web.UI.WebControls.FontUnit(New Global.System.Web.UI.WebControls.Unit(13.0R, Global.System.Web.UI.WebControls.UnitType.Pixel))
             Me.__BuildControl__control4(ctrl.Nodes)
             Me.__BuildControl__control52(ctrl.CollapseAnimation)
             Me.__BuildControl__control53(ctrl.ExpandAnimation)
@@ -792,10 +783,8 @@ Namespace ASP
             Dim save As Global.System.Web.UI.WebControls.LinkButton
             Dim cancel As Global.System.Web.UI.WebControls.LinkButton
             Dim parser As Global.System.Web.UI.IParserAccessor
-            Dim size As Global.System.Web.UI.WebControls.Unit = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
-            ctrl.Width = size
-            size = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
-            ctrl.Height = size
+            ctrl.Width = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
+            ctrl.Height = New Global.System.Web.UI.WebControls.Unit(100.0R, Global.System.Web.UI.WebControls.UnitType.Percentage)
             ctrl.CssClass = "mainPanel"
             parser = ctrl
             parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        <div id=""innerPageContainer"" class=""innerPageContainer"" style=""overflow: visible;"">" & vbCrLf & "            <div id=""paddingContainer"" class=""paddingContainer"">" & vbCrLf & "         <div class=""title"">"))

@@ -3,7 +3,7 @@
 
 ''' <summary>Speaks HTTP to the site as test.sh starts it, signed in as a stand-in account, and makes rows in its database.</summary>
 Public Module Site
-    Public ReadOnly BaseUrl As String = If(Environment.GetEnvironmentVariable("SITE_URL"), "http://127.0.0.1:8080")
+    Public Const BaseUrl As String = "http://127.0.0.1:8080"
     Public Const EditPath As String = "/admin/securityadmins/edit.aspx"
 
     Private ReadOnly DatabasePath As String = Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", "src", "App_Data", "Security.db")
